@@ -23,6 +23,8 @@ Partial Public Class fnhap2
                 End If
             End If
         Next
+        ds = New DataSet
+        con = New OleDbConnection
         con.ConnectionString = _fdata
         CurrentRow = 0
         con.Open()

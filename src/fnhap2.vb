@@ -40,8 +40,7 @@ Partial Public Class fnhap2
     ''' </summary>
     Dim bgmoi As Boolean
     ''' <summary>
-    ''' Starts as Nothing until assigned. Any member reached through it before assignment throws a
-    ''' NullReferenceException.
+    ''' Created by the load, like ds; the grid's save and delete open a new one.
     ''' </summary>
     Private con As OleDbConnection
 

@@ -212,7 +212,7 @@ Public Class khaithac
         com.Dispose()
     End Sub
 
-    Private Sub Ttuthang_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Ttuthang_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ttuthang.KeyPress
         ' Accepts only BackSpace and digits
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Not Char.IsNumber(e.KeyChar) Then
@@ -221,7 +221,7 @@ Public Class khaithac
         End If
     End Sub
 
-    Private Sub Ttunam_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Ttunam_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ttunam.KeyPress
         ' Accepts only BackSpace and digits
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Not Char.IsNumber(e.KeyChar) Then
@@ -230,7 +230,7 @@ Public Class khaithac
         End If
     End Sub
 
-    Private Sub Tdenthang_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Tdenthang_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tdenthang.KeyPress
         ' Accepts only BackSpace and digits
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Not Char.IsNumber(e.KeyChar) Then
@@ -239,7 +239,7 @@ Public Class khaithac
         End If
     End Sub
 
-    Private Sub Tdennam_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Tdennam_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tdennam.KeyPress
         ' Accepts only BackSpace and digits
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Not Char.IsNumber(e.KeyChar) Then
