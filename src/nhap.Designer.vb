@@ -76,23 +76,6 @@ Partial Class nhap
         Me.Ltendv.TabIndex = 22
         Me.Ltendv.Text = "Ltendv"
         '
-        'Label1..Label247, TextBox1..TextBox247: the fields D1..D247, fifty to a column
-        '
-        For i As Integer = 1 To _struongp1
-            Dim nhan As New System.Windows.Forms.Label()
-            nhan.AutoSize = True
-            nhan.Location = New System.Drawing.Point(23 + ((i - 1) \ 50) * 125, 31 + ((i - 1) Mod 50) * 20)
-            nhan.Name = "Label" & i.ToString
-            nhan.Text = "D" & i.ToString
-            Dim o As New System.Windows.Forms.TextBox()
-            o.Location = New System.Drawing.Point(65 + ((i - 1) \ 50) * 125, 29 + ((i - 1) Mod 50) * 20)
-            o.Name = "TextBox" & i.ToString
-            o.Size = New System.Drawing.Size(55, 20)
-            o.TabIndex = 1 + i
-            Me.Controls.Add(nhan)
-            Me.Controls.Add(o)
-        Next
-        '
         'Bxoa
         '
         Me.Bxoa.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -315,6 +298,23 @@ Partial Class nhap
         Me.Controls.Add(Me.Ltendv)
         Me.Controls.Add(Me.dv)
         Me.Controls.Add(Me.lfdonvi)
+        '
+        'Label1..Label247, TextBox1..TextBox247: the fields D1..D247, fifty to a column
+        '
+        For i As Integer = 1 To _struongp1
+            Dim nhan As New System.Windows.Forms.Label()
+            nhan.AutoSize = True
+            nhan.Location = New System.Drawing.Point(23 + ((i - 1) \ 50) * 125, 31 + ((i - 1) Mod 50) * 20)
+            nhan.Name = "Label" & i.ToString
+            nhan.Text = "D" & i.ToString
+            Dim o As New System.Windows.Forms.TextBox()
+            o.Location = New System.Drawing.Point(65 + ((i - 1) \ 50) * 125, 29 + ((i - 1) Mod 50) * 20)
+            o.Name = "TextBox" & i.ToString
+            o.Size = New System.Drawing.Size(55, 20)
+            o.TabIndex = 1 + i
+            Me.Controls.Add(nhan)
+            Me.Controls.Add(o)
+        Next
         Me.KeyPreview = True
         Me.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
         Me.Name = "nhap"
