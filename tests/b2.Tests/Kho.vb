@@ -15,6 +15,7 @@ Public Class Kho
     ''' <summary>What the test does with a dialog that a form opens.</summary>
     Public XuLy As Action(Of Form)
     Private WithEvents Dem As New Timer With {.Interval = 50}
+    Private Shared Nay As Kho
 
     Private Shared Function TimGoc() As String
         Dim d As String = AppDomain.CurrentDomain.BaseDirectory
@@ -35,6 +36,8 @@ Public Class Kho
         _thumuc = ThuMuc
         _fchung = _sdriver & "Data Source=" & _thumuc & "chung\chung.mdb"
         _fdata = Nothing
+        If Nay IsNot Nothing Then Nay.Dem.Stop()
+        Nay = Me
         Dem.Start()
         If ky IsNot Nothing Then Chon(ky, nam)
     End Sub
@@ -97,7 +100,7 @@ Public Class Kho
     End Sub
 
     ''' <summary>Calls a form's private event handler, as its control would.</summary>
-    Public Shared Sub Goi(f As Object, ten As String)
-        f.GetType().GetMethod(ten, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(f, {f, EventArgs.Empty})
+    Public Shared Sub Goi(f As Object, ten As String, Optional e As EventArgs = Nothing)
+        f.GetType().GetMethod(ten, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(f, {f, If(e, EventArgs.Empty)})
     End Sub
 End Class

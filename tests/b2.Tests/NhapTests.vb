@@ -1,3 +1,5 @@
+Imports System.ComponentModel
+
 Public Class BatDauTests
     <Fact>
     Public Sub KyHopLeTaoTepVaDatNhan()
@@ -8,5 +10,95 @@ Public Class BatDauTests
         Assert.Equal("Cục Thống kê tỉnh Hà Nam", Kho.ManHinh.Lcoquan.Text)
         Assert.Equal("BÁO CÁO THỐNG KÊ BIỂU 02", Kho.ManHinh.tieudebieu.Text)
         Assert.Empty(k.Du("select * from tdata1"))
+    End Sub
+
+    <Fact>
+    Public Sub KySaiHoacNamTruoc2019BiTuChoi()
+        Dim k As New Kho(Nothing)
+        k.Chon("15", "2021")
+        k.Chon("3", "2018")
+        k.Chon("", "")
+        Assert.Null(_fdata)
+        Assert.False(Directory.Exists(k.ThuMuc & "data"))
+        Assert.Equal({"Xem lại kỳ thống kê!", "Xem lại kỳ thống kê!", "Xem lại kỳ thống kê!"}, k.ThongBao)
+    End Sub
+End Class
+
+Public Class NhapTests
+    Private Shared Sub GhiSuaXoa(f As Form, bang As String, cot1 As String)
+        Dim k = New Kho
+        _bang = bang
+        f.Show()
+        f.Controls("dv").Text = "002"
+        f.Controls("TextBox1").Text = "10"
+        f.Controls("TextBox2").Text = "5"
+        CType(f.Controls("Bghi"), Button).PerformClick()
+        Dim doc As String = "select id,dv," & cot1 & " from " & bang
+        Assert.Equal({"1|002|10|5|0"}, k.Du(doc))
+        f.Controls("TextBox2").Text = "6"
+        CType(f.Controls("Bghi"), Button).PerformClick()
+        Assert.Equal({"1|002|10|6|0"}, k.Du(doc))
+        CType(f.Controls("Bxoa"), Button).PerformClick()
+        Assert.Empty(k.Du(doc))
+        Assert.Equal({"Một bản ghi đã bị xoá!"}, k.ThongBao)
+    End Sub
+
+    <Fact>
+    Public Sub PhanIGhiSuaXoa()
+        GhiSuaXoa(New nhap, "hdata1", "d1,d2,d3")
+    End Sub
+
+    <Fact>
+    Public Sub PhanIIGhiSuaXoa()
+        GhiSuaXoa(New fnhap2, "tdata2", "d248,d249,d250")
+    End Sub
+
+    <Fact>
+    Public Sub MaDonViSaiBiBao()
+        Dim k As New Kho
+        _bang = "tdata2"
+        Dim f As New fnhap2
+        f.Show()
+        f.dv.Text = "999"
+        Dim e As New CancelEventArgs
+        Kho.Goi(f, "dv_Validating", e)
+        Assert.True(e.Cancel)
+        Assert.Equal({"Nhập không đúng đơn vị!"}, k.ThongBao)
+    End Sub
+
+    <Fact>
+    Public Sub MaTrongMoTracuuVaNhanMaChon()
+        Dim k As New Kho
+        _bang = "hdata2"
+        Dim f As New fnhap2
+        f.Show()
+        k.XuLy = Sub(d)
+                     Dim t = CType(d, tracuu)
+                     t.dluoi.CurrentCell = t.dluoi.Rows(2).Cells(0)
+                     t.Bchon.PerformClick()
+                 End Sub
+        Kho.Goi(f, "dv_Validating", New CancelEventArgs)
+        Assert.Equal("003", f.dv.Text)
+        Assert.Equal("Phòng Thống kê huyện Gia Lâm", f.Ltendv.Text)
+        Assert.Equal("Thống kê cấp huyện", Global.b2.My.MyProject.Forms.tracuu.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LuoiGhiVaXoaDong()
+        Dim k As New Kho
+        _bang = "tdata1"
+        k.Du("insert into tdata1(dv,d1) values('001',1),('002',2)")
+        Dim sau As New Dictionary(Of String, String()) From {{"Button2", {"1|001|1|", "2|002|2|9"}}, {"Button3", {"1|001|1|"}}}
+        For Each nut As String In sau.Keys
+            Dim f As New nhap
+            f.Show()
+            f.Bshowdata.PerformClick()
+            f.dluoi.Rows(1).Cells(2).Value = 9
+            f.dluoi.CurrentCell = f.dluoi.Rows(1).Cells(2)
+            CType(f.thung.Controls(nut), Button).PerformClick()
+            f.Dispose()
+            Assert.Equal(sau(nut), k.Du("select id,dv,d1,d2 from tdata1"))
+        Next
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, k.ThongBao.Where(Function(t) t.StartsWith("Một")))
     End Sub
 End Class
