@@ -14,6 +14,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
         Implements IDisposable
         Friend Sqlite As SqliteConnection
+        Friend Tep As String
 
         Shared Sub New()
             SqliteFunction.RegisterFunction(GetType(FirstFunction))
@@ -41,8 +42,8 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Sub Open()
-            Dim tep As String = TepCo(Regex.Match(ConnectionString, "Data Source=([^;]*)", RegexOptions.IgnoreCase).Groups(1).Value)
-            Sqlite = New SqliteConnection("Data Source=" & tep)
+            Tep = TepCo(Regex.Match(ConnectionString, "Data Source=([^;]*)", RegexOptions.IgnoreCase).Groups(1).Value)
+            Sqlite = New SqliteConnection("Data Source=" & Tep)
             Sqlite.Open()
         End Sub
 
@@ -82,7 +83,7 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' Runs the statement on SQLite: FROM [t] IN '&lt;file&gt;' becomes [&lt;file&gt;].[t], and each
-        ''' file named as [&lt;file&gt;] is attached under that very name for the run.
+        ''' other file named as [&lt;file&gt;] is attached under that very name for the run.
         ''' </summary>
         Friend Function Chay(Of T)(sql As String, lam As Func(Of SqliteCommand, T), Optional giuLai As Boolean = False) As T
             Dim con As SqliteConnection = Connection.Sqlite
@@ -91,6 +92,11 @@ Namespace Global.System.Data.OleDb
             For Each m As Match In Regex.Matches(sql, "\[([^\[\];]*[\\/.][^\[\];]*)\]\.\[")
                 Dim ten As String = m.Groups(1).Value
                 If tep.Contains(ten) OrElse DaGan(con, ten) Then Continue For
+                ' The connection's own file is read as main: a second copy of it would lock the writes.
+                If Path.GetFullPath(OleDbConnection.TepCo(ten)) = Path.GetFullPath(Connection.Tep) Then
+                    sql = sql.Replace("[" & ten & "].", "main.")
+                    Continue For
+                End If
                 Using gan As New SqliteCommand("ATTACH DATABASE ? AS [" & ten & "]", con)
                     gan.Parameters.Add(New SqliteParameter With {.Value = OleDbConnection.TepCo(ten)})
                     gan.ExecuteNonQuery()

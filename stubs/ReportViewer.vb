@@ -51,7 +51,7 @@ Namespace Global.Microsoft.Reporting.WinForms
 
     Public Class ReportViewer
         Inherits UserControl
-        Public ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True}
+        Public ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
         Public ReadOnly ThamSo As New Label With {.Dock = DockStyle.Top, .AutoSize = True}
 
         Public Sub New()
