@@ -92,13 +92,14 @@ Namespace Global.System.Data.OleDb
             For Each m As Match In Regex.Matches(sql, "\[([^\[\];]*[\\/.][^\[\];]*)\]\.\[")
                 Dim ten As String = m.Groups(1).Value
                 If tep.Contains(ten) OrElse DaGan(con, ten) Then Continue For
+                Dim tepGan As String = OleDbConnection.TepCo(ten)
                 ' The connection's own file is read as main: a second copy of it would lock the writes.
-                If Path.GetFullPath(OleDbConnection.TepCo(ten)) = Path.GetFullPath(Connection.Tep) Then
+                If Path.GetFullPath(tepGan) = Path.GetFullPath(Connection.Tep) Then
                     sql = sql.Replace("[" & ten & "].", "main.")
                     Continue For
                 End If
                 Using gan As New SqliteCommand("ATTACH DATABASE ? AS [" & ten & "]", con)
-                    gan.Parameters.Add(New SqliteParameter With {.Value = OleDbConnection.TepCo(ten)})
+                    gan.Parameters.Add(New SqliteParameter With {.Value = tepGan})
                     gan.ExecuteNonQuery()
                 End Using
                 tep.Add(ten)
