@@ -214,12 +214,6 @@ Public Class nhap
     End Sub
 
 
-    Private Sub bthungt_Click(sender As Object, e As EventArgs)
-        CurrentRow = dluoi.CurrentRow.Index
-        ShowData(CurrentRow)
-        thung.Visible = False
-    End Sub
-
     Private Sub Bthem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bthem.Click
         If Tid.Text = Nothing Then Bghi_Click(sender, e)
         dv.Clear()
