@@ -192,7 +192,7 @@ Public Class nhap
             End If
             n = ds.Tables(_bang).Rows.Count
             For j As Integer = 0 To n - 1
-                If RTrim(ds.Tables(_bang).Rows(j).Item("dv").ToString) = dv.Text Then
+                If RTrim(ds.Tables(_bang).Rows(j).Item("dv").ToString) = dv.Text And ds.Tables(_bang).Rows(j).Item("id").ToString <> Tid.Text Then
                     MsgBox("Đơn vị này đã nhập rồi!")
                 End If
             Next

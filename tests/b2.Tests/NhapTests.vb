@@ -53,6 +53,26 @@ Public Class NhapTests
         GhiSuaXoa(New fnhap2, "tdata2", "d248,d249,d250")
     End Sub
 
+    Private Shared Sub DonViDaNhap(k As Kho, f As Form, bang As String)
+        _bang = bang
+        f.Show()
+        Kho.Goi(f, "dv_Validating", New CancelEventArgs)
+        Assert.Empty(k.ThongBao)
+        CType(f.Controls("Bthem"), Button).PerformClick()
+        f.Controls("dv").Text = "001"
+        Kho.Goi(f, "dv_Validating", New CancelEventArgs)
+        Assert.Equal({"Đơn vị này đã nhập rồi!"}, k.ThongBao)
+        k.ThongBao.Clear()
+    End Sub
+
+    <Fact>
+    Public Sub DonViDaNhapChiBaoChoDongMoi()
+        Dim k As New Kho
+        k.Du("insert into tdata1(dv) values('001'); insert into hdata2(dv) values('001')")
+        DonViDaNhap(k, New nhap, "tdata1")
+        DonViDaNhap(k, New fnhap2, "hdata2")
+    End Sub
+
     <Fact>
     Public Sub MaDonViSaiBiBao()
         Dim k As New Kho
@@ -99,6 +119,6 @@ Public Class NhapTests
             f.Dispose()
             Assert.Equal(sau(nut), k.Du("select id,dv,d1,d2 from tdata1"))
         Next
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, k.ThongBao.Where(Function(t) t.StartsWith("Một")))
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, k.ThongBao)
     End Sub
 End Class
