@@ -262,6 +262,7 @@ Partial Public Class fnhap2
         Next
         ShowData(CurrentRow)
         thung.Visible = False
+        dluoi.DataSource = Nothing
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -289,9 +290,11 @@ Partial Public Class fnhap2
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
+            dluoi.DataSource = Nothing
             Me.ds.Clear()
             da = New OleDbDataAdapter(msql, con)
             da.Fill(Me.ds, _bang)
+            Bshowdata_Click(sender, e)
             da.Dispose()
             con.Close()
             com.Dispose()
@@ -344,9 +347,11 @@ Partial Public Class fnhap2
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
+        dluoi.DataSource = Nothing
         ds.Clear()
         da = New OleDbDataAdapter(msql, con)
         da.Fill(Me.ds, _bang)
+        Bshowdata_Click(sender, e)
         con.Close()
         com.Dispose()
         MsgBox("Một bản ghi đã được cập nhật!")

@@ -259,6 +259,7 @@ Public Class nhap
         Next
         ShowData(CurrentRow)
         thung.Visible = False
+        dluoi.DataSource = Nothing
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -286,9 +287,11 @@ Public Class nhap
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
+            dluoi.DataSource = Nothing
             Me.ds.Clear()
             da = New OleDbDataAdapter(msql, con)
             da.Fill(Me.ds, _bang)
+            Bshowdata_Click(sender, e)
             da.Dispose()
             con.Close()
             com.Dispose()
@@ -341,9 +344,11 @@ Public Class nhap
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
+        dluoi.DataSource = Nothing
         ds.Clear()
         da = New OleDbDataAdapter(msql, con)
         da.Fill(Me.ds, _bang)
+        Bshowdata_Click(sender, e)
         con.Close()
         com.Dispose()
         MsgBox("Một bản ghi đã được cập nhật!")

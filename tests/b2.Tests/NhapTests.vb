@@ -103,22 +103,37 @@ Public Class NhapTests
         Assert.Equal("Thống kê cấp huyện", Global.b2.My.MyProject.Forms.tracuu.Text)
     End Sub
 
+    Private Shared Sub LuoiGhiVaXoa(k As Kho, f As Form, bang As String, cot As String)
+        _bang = bang
+        k.Du("insert into " & bang & "(dv," & cot & ") values('001',1,null),('002',2,null)")
+        Dim doc As String = "select dv," & cot & " from " & bang
+        Dim bam = Sub(ten As String) CType(f.Controls.Find(ten, True)(0), Button).PerformClick()
+        Dim dluoi = CType(f.Controls.Find("dluoi", True)(0), DataGridView)
+        Dim luoi = Function() dluoi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value.ToString & "|" & r.Cells(1).Value.ToString & "|" & r.Cells(2).Value.ToString)
+        f.Show()
+        Dim sau As New Dictionary(Of String, String()) From {{"Button2", {"001|1|", "002|2|9"}}, {"Button3", {"001|1|"}}}
+        For Each nut As String In sau.Keys
+            bam("Bshowdata")
+            dluoi.Rows(1).Cells(2).Value = 9
+            dluoi.CurrentCell = dluoi.Rows(1).Cells(2)
+            bam(nut)
+            Assert.Equal(sau(nut), k.Du(doc))
+            Assert.Equal(sau(nut), luoi())
+            bam("bthungt")
+            Assert.Equal("001", f.Controls("dv").Text)
+        Next
+        f.Controls("TextBox2").Text = "7"
+        bam("Bghi")
+        bam("Bshowdata")
+        Assert.Equal({"001|1|7"}, luoi())
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, k.ThongBao)
+        k.ThongBao.Clear()
+    End Sub
+
     <Fact>
     Public Sub LuoiGhiVaXoaDong()
         Dim k As New Kho
-        _bang = "tdata1"
-        k.Du("insert into tdata1(dv,d1) values('001',1),('002',2)")
-        Dim sau As New Dictionary(Of String, String()) From {{"Button2", {"1|001|1|", "2|002|2|9"}}, {"Button3", {"1|001|1|"}}}
-        For Each nut As String In sau.Keys
-            Dim f As New nhap
-            f.Show()
-            f.Bshowdata.PerformClick()
-            f.dluoi.Rows(1).Cells(2).Value = 9
-            f.dluoi.CurrentCell = f.dluoi.Rows(1).Cells(2)
-            CType(f.thung.Controls(nut), Button).PerformClick()
-            f.Dispose()
-            Assert.Equal(sau(nut), k.Du("select id,dv,d1,d2 from tdata1"))
-        Next
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, k.ThongBao)
+        LuoiGhiVaXoa(k, New nhap, "tdata1", "d1,d2")
+        LuoiGhiVaXoa(k, New fnhap2, "hdata2", "d248,d249")
     End Sub
 End Class
