@@ -21,7 +21,11 @@ Public Class baocao
         fkn.Open()
         ' Closing brackets in _bieu are doubled so the table name stays one bracketed identifier.
         doc = New OleDbDataAdapter("select * from [nen" + Replace(_bieu, "]", "]]") + "]", fkn)
-        doc.Fill(dta)
+        Try
+            doc.Fill(dta)
+        Finally
+            fkn.Close()
+        End Try
         'Code báo cáo
         'Chèn dữ liệu
         ReportViewer1.Reset()
@@ -70,7 +74,6 @@ Public Class baocao
         doc.Dispose()
         dta.Dispose()
         cmm.Dispose()
-        fkn.Close()
     End Sub
 
 End Class

@@ -129,21 +129,25 @@ Partial Public Class fnhap2
                 Next
                 xuat = xuat & ")"
                 con.Open()
-                co = New OleDbCommand(xuat, con)
-                co.Parameters.AddWithValue("@dv", dv.Text)
-                For i As Integer = _struongp1 + 1 To _struongp2
-                    co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & (i - _struongp1).ToString).Text)
-                Next
-                co.ExecuteNonQuery()
-                co.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ds.Clear()
-                da = New OleDbDataAdapter(msql, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
-                ShowData(ds.Tables(_bang).Rows.Count - 1)
+                Try
+                    co = New OleDbCommand(xuat, con)
+                    co.Parameters.AddWithValue("@dv", dv.Text)
+                    For i As Integer = _struongp1 + 1 To _struongp2
+                        co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & (i - _struongp1).ToString).Text)
+                    Next
+                    co.ExecuteNonQuery()
+                    co.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ds.Clear()
+                    da = New OleDbDataAdapter(msql, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
+                CurrentRow = ds.Tables(_bang).Rows.Count - 1
+                ShowData(CurrentRow)
             Else
                 xuat = "update " & _bang & " set dv=?"
                 For i As Integer = _struongp1 + 1 To _struongp2
@@ -152,20 +156,23 @@ Partial Public Class fnhap2
                 Next
                 xuat = xuat & " where id=" & Tid.Text
                 con.Open()
-                co = New OleDbCommand(xuat, con)
-                co.Parameters.AddWithValue("@dv", dv.Text)
-                For i As Integer = _struongp1 + 1 To _struongp2
-                    co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & (i - _struongp1).ToString).Text)
-                Next
-                co.ExecuteNonQuery()
-                co.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ds.Clear()
-                da = New OleDbDataAdapter(msql, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
+                Try
+                    co = New OleDbCommand(xuat, con)
+                    co.Parameters.AddWithValue("@dv", dv.Text)
+                    For i As Integer = _struongp1 + 1 To _struongp2
+                        co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & (i - _struongp1).ToString).Text)
+                    Next
+                    co.ExecuteNonQuery()
+                    co.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ds.Clear()
+                    da = New OleDbDataAdapter(msql, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
                 ShowData(CurrentRow)
             End If
         End If
@@ -246,20 +253,23 @@ Partial Public Class fnhap2
             da.Fill(ds, _bang)
             da.Dispose()
             con.Close()
-            ShowData(0)
+            CurrentRow = 0
+            ShowData(CurrentRow)
         End If
 
     End Sub
 
     Private Sub bthungt_Click_1(sender As Object, e As System.EventArgs) Handles bthungt.Click
 
-        Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
-        Dim ds1 As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
-        Dim n As Integer = ds.Tables(_bang).Rows.Count
+        If dluoi.CurrentRow IsNot Nothing Then
+            Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+            Dim ds1 As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
+            Dim n As Integer = ds.Tables(_bang).Rows.Count
 
-        For i As Integer = 0 To n - 1
-            If ds.Tables(_bang).Rows(i).Item("id").ToString = ds1 Then CurrentRow = i
-        Next
+            For i As Integer = 0 To n - 1
+                If ds.Tables(_bang).Rows(i).Item("id").ToString = ds1 Then CurrentRow = i
+            Next
+        End If
         ShowData(CurrentRow)
         thung.Visible = False
         dluoi.DataSource = Nothing
@@ -287,6 +297,7 @@ Partial Public Class fnhap2
             Try
                 com = New OleDbCommand(xoa, con)
                 com.ExecuteNonQuery()
+                MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
@@ -298,7 +309,6 @@ Partial Public Class fnhap2
             da.Dispose()
             con.Close()
             com.Dispose()
-            MsgBox("Một bản ghi đã xóa!")
         End If
     End Sub
 
@@ -344,6 +354,7 @@ Partial Public Class fnhap2
                 com.Parameters.AddWithValue("@p" & k.ToString, vals(k))
             Next
             com.ExecuteNonQuery()
+            MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
@@ -354,7 +365,6 @@ Partial Public Class fnhap2
         Bshowdata_Click(sender, e)
         con.Close()
         com.Dispose()
-        MsgBox("Một bản ghi đã được cập nhật!")
     End Sub
 
 End Class

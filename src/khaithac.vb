@@ -11,7 +11,7 @@ Public Class khaithac
         thung.Visible = False
         ReportViewer1.Visible = True
         xcapbc = "Cộng dồn "
-        congdon()
+        If Not congdon() Then Exit Sub
         tbaocao("haicap1", 1, _struongp1)
         tbaocao("haicap2", _struongp1 + 1, _struongp2)
         _bang = "haicap"
@@ -25,7 +25,11 @@ Public Class khaithac
         cn.Open()
         adapter = New OleDbDataAdapter("select * from nen" & _bieu, cn)
 
-        adapter.Fill(datatable)
+        Try
+            adapter.Fill(datatable)
+        Finally
+            cn.Close()
+        End Try
         ReportViewer1.Reset()
         ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
         ReportViewer1.LocalReport.DataSources.Clear()
@@ -86,7 +90,6 @@ Public Class khaithac
         ReportViewer1.RefreshReport()
         adapter.Dispose()
         ham.Dispose()
-        cn.Close()
     End Sub
     Private Sub Bkhaithac_Click(sender As Object, e As EventArgs) Handles Bkhaithac.Click
         ' The table name depends on the level and is set before the lookup dialog opens. An empty
@@ -100,11 +103,15 @@ Public Class khaithac
     Private Sub khaithac_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ReportViewer1.Reset()
     End Sub
-    Sub congdon()
+    Function congdon() As Boolean
         xcanam = 0
+        xtunam = 0
+        xdennam = 0
+        xtuthang = 0
+        xdenthang = 0
         Dim r As RadioButton
-        ' These values are class fields, so a box left empty keeps the value from the previous
-        ' run.
+        ' A box left empty leaves its value at zero, which the check below rejects, so no value
+        ' is kept from the previous run.
         If Ttunam.Text <> Nothing Then xtunam = Ttunam.Text
         If Tdennam.Text <> Nothing Then xdennam = Tdennam.Text
         If Ttuthang.Text <> Nothing Then xtuthang = Ttuthang.Text
@@ -135,7 +142,7 @@ Public Class khaithac
         If xtuthang < 1 Or xdenthang < 1 Or xtuthang > 14 _
             Or xdenthang > 14 Or xtunam < 2019 Or xdennam < xtunam Then
             MsgBox("Xem lại kỳ thống kê!")
-            Exit Sub
+            Return False
         End If
         Dim data As New OleDbConnection
         Dim com As New OleDbCommand
@@ -143,74 +150,78 @@ Public Class khaithac
         t = ""
         data = New OleDbConnection(_fdata)
         data.Open()
-        ' Both work tables are emptied first, so each run holds only the files of the chosen
-        ' period.
-        Dim ttt As String = "delete from haicap1"
-        com = New OleDbCommand(ttt, data)
-        com.ExecuteNonQuery()
-        ttt = "delete from haicap2"
-        com = New OleDbCommand(ttt, data)
-        com.ExecuteNonQuery()
-        ' " True " keeps the WHERE clause valid when no unit filter is applied.
-        Dim dk1 As String = " True "
-        If Tdonvi.Text <> Nothing Then
-            dk1 = " dv=?"
-        End If
-        Dim tram As String = _thumuc & "\data\B" & _bieu
-        Dim tamt As Integer
-        Dim thang As Integer
-        For iNam = xtunam To xdennam
-            If iNam = xtunam Then
-                tamt = xtuthang
-            Else
-                tamt = 1
+        Try
+            ' Both work tables are emptied first, so each run holds only the files of the chosen
+            ' period.
+            Dim ttt As String = "delete from haicap1"
+            com = New OleDbCommand(ttt, data)
+            com.ExecuteNonQuery()
+            ttt = "delete from haicap2"
+            com = New OleDbCommand(ttt, data)
+            com.ExecuteNonQuery()
+            ' " True " keeps the WHERE clause valid when no unit filter is applied.
+            Dim dk1 As String = " True "
+            If Tdonvi.Text <> Nothing Then
+                dk1 = " dv=?"
             End If
-            If iNam = xdennam Then
-                thang = xdenthang
-            Else
-                thang = 12
-            End If
-            For iThang = tamt To thang
-                ' The file suffix is a two-digit month followed by the year minus 2000. For
-                ' example, month 3 of 2021 gives "0321", and the six-month code of 2020 gives
-                ' "1320".
-                t = iThang.ToString & LTrim(iNam - 2000).ToString
-                If iThang < 10 Then
-                    t = "0" & LTrim(iThang.ToString) & LTrim(iNam - 2000).ToString
+            Dim tram As String = _thumuc & "\data\B" & _bieu
+            Dim tamt As Integer
+            Dim thang As Integer
+            For iNam = xtunam To xdennam
+                If iNam = xtunam Then
+                    tamt = xtuthang
+                Else
+                    tamt = 1
                 End If
-                ' A month whose data file does not exist is skipped without any message, so the
-                ' totals cover only the files that were found.
-                If System.IO.File.Exists(tram & t & ".t" & _xdonvi) Then
-                    ' The district tables load for "Cấp huyện", "Cấp tỉnh+huyện" or an empty
-                    ' level. The province tables load for every level except "Cấp huyện".
-                    If Ccap.Text <> "Cấp tỉnh" Then
-                        tt = "INSERT INTO haicap1 select * from [hdata1] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                        com = New OleDbCommand(tt, data)
-                        ' OLE DB parameters are matched by position. Each command has one "?", so
-                        ' exactly one value is added, and only when a unit is given.
-                        If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
-                        com.ExecuteNonQuery()
-                        tt = "INSERT INTO haicap2 select * from [hdata2] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                        com = New OleDbCommand(tt, data)
-                        If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
-                        com.ExecuteNonQuery()
-                    End If
-                    If Ccap.Text <> "Cấp huyện" Then
-                        tt = "INSERT INTO haicap1 select * from [tdata1] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                        com = New OleDbCommand(tt, data)
-                        If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
-                        com.ExecuteNonQuery()
-                        tt = "INSERT INTO haicap2 select * from [tdata2] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                        com = New OleDbCommand(tt, data)
-                        If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
-                        com.ExecuteNonQuery()
-                    End If
+                If iNam = xdennam Then
+                    thang = xdenthang
+                Else
+                    thang = 12
                 End If
+                For iThang = tamt To thang
+                    ' The file suffix is a two-digit month followed by the year minus 2000. For
+                    ' example, month 3 of 2021 gives "0321", and the six-month code of 2020 gives
+                    ' "1320".
+                    t = iThang.ToString & LTrim(iNam - 2000).ToString
+                    If iThang < 10 Then
+                        t = "0" & LTrim(iThang.ToString) & LTrim(iNam - 2000).ToString
+                    End If
+                    ' A month whose data file does not exist is skipped without any message, so the
+                    ' totals cover only the files that were found.
+                    If System.IO.File.Exists(tram & t & ".t" & _xdonvi) Then
+                        ' The district tables load for "Cấp huyện", "Cấp tỉnh+huyện" or an empty
+                        ' level. The province tables load for every level except "Cấp huyện".
+                        If Ccap.Text <> "Cấp tỉnh" Then
+                            tt = "INSERT INTO haicap1 select * from [hdata1] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(tt, data)
+                            ' OLE DB parameters are matched by position. Each command has one "?", so
+                            ' exactly one value is added, and only when a unit is given.
+                            If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
+                            com.ExecuteNonQuery()
+                            tt = "INSERT INTO haicap2 select * from [hdata2] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(tt, data)
+                            If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
+                            com.ExecuteNonQuery()
+                        End If
+                        If Ccap.Text <> "Cấp huyện" Then
+                            tt = "INSERT INTO haicap1 select * from [tdata1] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(tt, data)
+                            If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
+                            com.ExecuteNonQuery()
+                            tt = "INSERT INTO haicap2 select * from [tdata2] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(tt, data)
+                            If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
+                            com.ExecuteNonQuery()
+                        End If
+                    End If
+                Next
             Next
-        Next
-        data.Close()
-        com.Dispose()
-    End Sub
+        Finally
+            data.Close()
+            com.Dispose()
+        End Try
+        Return True
+    End Function
 
     Private Sub Ttuthang_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ttuthang.KeyPress
         ' Accepts only BackSpace and digits
@@ -253,7 +264,7 @@ Public Class khaithac
         Dim da As OleDbDataAdapter
         Dim i As Integer = 0
         xcapbc = "Cộng dồn "
-        congdon()
+        If Not congdon() Then Exit Sub
         thung.Visible = True
         ReportViewer1.Visible = False
         data = New OleDbConnection(_fdata)
@@ -286,6 +297,7 @@ Public Class khaithac
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim ex As String = InputBox("Tên file Excel bao gồm cả thư mục", "Chuyển dữ liệu ra File Excel theo đơn vị")
+        If ex = Nothing Then Exit Sub
         Dim data As New OleDbConnection
         Dim com As New OleDbCommand
         data = New OleDbConnection(_fdata)
@@ -297,12 +309,12 @@ Public Class khaithac
             zz = fsql & " INTO [Excel 12.0 Xml;DATABASE=" & ex & ".xlsx;HDR=Yes;].[tonghop] " & lsql
             com = New OleDbCommand(zz, data)
             com.ExecuteNonQuery()
+            MsgBox("Đã thực hiện xong!")
         Catch ex1 As Exception
-            MsgBox("Tên file không hợp lệ hoặc đã tồn tại!")
+            MsgBox("Tên file không hợp lệ hoặc đã tồn tại!" & vbCrLf & ex1.Message)
         End Try
         data.Close()
         com.Dispose()
-        MsgBox("Đã thực hiện xong!")
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim data As New OleDbConnection
@@ -310,7 +322,7 @@ Public Class khaithac
         Dim da As OleDbDataAdapter
         Dim i As Integer = 0
         xcapbc = "Cộng dồn "
-        congdon()
+        If Not congdon() Then Exit Sub
         thung.Visible = True
         ReportViewer1.Visible = False
         data = New OleDbConnection(_fdata)

@@ -25,7 +25,11 @@ Public Class kiemtra
         con1.Open()
         'lay cac ket qua 
         adapter = New OleDbDataAdapter("select * from inloi order by dv", con1)
-        adapter.Fill(table)
+        Try
+            adapter.Fill(table)
+        Finally
+            con1.Close()
+        End Try
         Me.ReportViewer1.Reset()
         Me.ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
         Me.ReportViewer1.LocalReport.DataSources.Clear()
@@ -46,7 +50,6 @@ Public Class kiemtra
         adapter.Dispose()
         table.Dispose()
         cmd1.Dispose()
-        con1.Close()
         cmd1.Dispose()
     End Sub
 
@@ -102,28 +105,31 @@ Public Class kiemtra
         Dim cmd1 As New OleDbCommand
         con1 = New OleDbConnection(_fdata)
         con1.Open()
-        Dim strSQL As String = "delete from inloi"
-        cmd1 = New OleDbCommand(strSQL, con1)
-        cmd1.ExecuteNonQuery()
-        'cung cap xa
-        strSQL = "INSERT INTO inloi(dv,loi) select dv,'Sai mã đơn vị' as loi from [" & _bang & "] where dv not in (select ma from [" & _thumuc & "chung\chung.mdb].[dv])"
-        cmd1 = New OleDbCommand(strSQL, con1)
-        cmd1.ExecuteNonQuery()
-
-        'luu vao bang loi
-        strSQL = "INSERT INTO inloi(dv,loi) select dv,'Trùng đơn vị' as loi from [" & _bang & "] group by dv having count(id)>1"
-        cmd1 = New OleDbCommand(strSQL, con1)
-        cmd1.ExecuteNonQuery()
-        'luu vao bang cac quy tac
-        For i = 0 To _slqt - 1
-            ' Each rule serves both as a WHERE condition and as the error text. Quotes are doubled
-            ' only in the text copy so that it fits inside the string literal.
-            strSQL = "INSERT INTO inloi select dv,'" & Replace(_mqt(i), "'", "''") & "' as loi from [" & _bang & "] where " & _mqt(i)
+        Try
+            Dim strSQL As String = "delete from inloi"
             cmd1 = New OleDbCommand(strSQL, con1)
             cmd1.ExecuteNonQuery()
-        Next
-        cmd1.Dispose()
-        con1.Close()
+            'cung cap xa
+            strSQL = "INSERT INTO inloi(dv,loi) select dv,'Sai mã đơn vị' as loi from [" & _bang & "] where dv not in (select ma from [" & _thumuc & "chung\chung.mdb].[dv])"
+            cmd1 = New OleDbCommand(strSQL, con1)
+            cmd1.ExecuteNonQuery()
+
+            'luu vao bang loi
+            strSQL = "INSERT INTO inloi(dv,loi) select dv,'Trùng đơn vị' as loi from [" & _bang & "] group by dv having count(id)>1"
+            cmd1 = New OleDbCommand(strSQL, con1)
+            cmd1.ExecuteNonQuery()
+            'luu vao bang cac quy tac
+            For i = 0 To _slqt - 1
+                ' Each rule serves both as a WHERE condition and as the error text. Quotes are doubled
+                ' only in the text copy so that it fits inside the string literal.
+                strSQL = "INSERT INTO inloi select dv,'" & Replace(_mqt(i), "'", "''") & "' as loi from [" & _bang & "] where " & _mqt(i)
+                cmd1 = New OleDbCommand(strSQL, con1)
+                cmd1.ExecuteNonQuery()
+            Next
+            cmd1.Dispose()
+        Finally
+            con1.Close()
+        End Try
         cmd1.Dispose()
     End Sub
 End Class

@@ -132,21 +132,25 @@ Public Class nhap
                 Next
                 xuat = xuat & ")"
                 con.Open()
-                co = New OleDbCommand(xuat, con)
-                co.Parameters.AddWithValue("@dv", dv.Text)
-                For i As Integer = 1 To _struongp1
-                    co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & i.ToString).Text)
-                Next
-                co.ExecuteNonQuery()
-                co.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ds.Clear()
-                da = New OleDbDataAdapter(msql, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
-                ShowData(ds.Tables(_bang).Rows.Count - 1)
+                Try
+                    co = New OleDbCommand(xuat, con)
+                    co.Parameters.AddWithValue("@dv", dv.Text)
+                    For i As Integer = 1 To _struongp1
+                        co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & i.ToString).Text)
+                    Next
+                    co.ExecuteNonQuery()
+                    co.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ds.Clear()
+                    da = New OleDbDataAdapter(msql, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
+                CurrentRow = ds.Tables(_bang).Rows.Count - 1
+                ShowData(CurrentRow)
             Else
                 xuat = "update " & _bang & " set dv=?"
                 For i As Integer = 1 To _struongp1
@@ -155,20 +159,23 @@ Public Class nhap
                 Next
                 xuat = xuat & " where id=" & Tid.Text
                 con.Open()
-                co = New OleDbCommand(xuat, con)
-                co.Parameters.AddWithValue("@dv", dv.Text)
-                For i As Integer = 1 To _struongp1
-                    co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & i.ToString).Text)
-                Next
-                co.ExecuteNonQuery()
-                co.Dispose()
-                ds.Dispose()
-                da.Dispose()
-                ds.Clear()
-                da = New OleDbDataAdapter(msql, con)
-                da.Fill(ds, _bang)
-                da.Dispose()
-                con.Close()
+                Try
+                    co = New OleDbCommand(xuat, con)
+                    co.Parameters.AddWithValue("@dv", dv.Text)
+                    For i As Integer = 1 To _struongp1
+                        co.Parameters.AddWithValue("@d" & i.ToString, Controls("textbox" & i.ToString).Text)
+                    Next
+                    co.ExecuteNonQuery()
+                    co.Dispose()
+                    ds.Dispose()
+                    da.Dispose()
+                    ds.Clear()
+                    da = New OleDbDataAdapter(msql, con)
+                    da.Fill(ds, _bang)
+                    da.Dispose()
+                Finally
+                    con.Close()
+                End Try
                 ShowData(CurrentRow)
             End If
         End If
@@ -243,20 +250,23 @@ Public Class nhap
             da.Fill(ds, _bang)
             da.Dispose()
             con.Close()
-            ShowData(0)
+            CurrentRow = 0
+            ShowData(CurrentRow)
         End If
 
     End Sub
 
     Private Sub bthungt_Click_1(sender As Object, e As System.EventArgs) Handles bthungt.Click
 
-        Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
-        Dim ds1 As String = row.Cells(_struongp1 + 1).Value.ToString
-        Dim n As Integer = ds.Tables(_bang).Rows.Count
+        If dluoi.CurrentRow IsNot Nothing Then
+            Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+            Dim ds1 As String = row.Cells(_struongp1 + 1).Value.ToString
+            Dim n As Integer = ds.Tables(_bang).Rows.Count
 
-        For i As Integer = 0 To n - 1
-            If ds.Tables(_bang).Rows(i).Item("id").ToString = ds1 Then CurrentRow = i
-        Next
+            For i As Integer = 0 To n - 1
+                If ds.Tables(_bang).Rows(i).Item("id").ToString = ds1 Then CurrentRow = i
+            Next
+        End If
         ShowData(CurrentRow)
         thung.Visible = False
         dluoi.DataSource = Nothing
@@ -284,6 +294,7 @@ Public Class nhap
             Try
                 com = New OleDbCommand(xoa, con)
                 com.ExecuteNonQuery()
+                MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
@@ -295,7 +306,6 @@ Public Class nhap
             da.Dispose()
             con.Close()
             com.Dispose()
-            MsgBox("Một bản ghi đã xóa!")
         End If
     End Sub
 
@@ -341,6 +351,7 @@ Public Class nhap
                 com.Parameters.AddWithValue("@p" & k.ToString, vals(k))
             Next
             com.ExecuteNonQuery()
+            MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
@@ -351,7 +362,6 @@ Public Class nhap
         Bshowdata_Click(sender, e)
         con.Close()
         com.Dispose()
-        MsgBox("Một bản ghi đã được cập nhật!")
     End Sub
 
 End Class

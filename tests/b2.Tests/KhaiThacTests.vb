@@ -58,11 +58,19 @@ Public Class KhaiThacTests
     End Sub
 
     <Fact>
-    Public Sub KyKhongHopLeBiBao()
-        Dim k As New Kho
-        Dim f = MoKhaiThac("3", "15")
+    Public Sub KyKhongHopLeBiBaoVaKhongCongLai()
+        Dim k = BaKy()
+        Dim f = MoKhaiThac("3", "3")
+        f.Bthuchien.PerformClick()
+        Dim truoc As String = f.ReportViewer1.ThamSo.Text
+        f.Ttunam.Text = "2018"
+        f.Bthuchien.PerformClick()
+        Assert.Equal(truoc, f.ReportViewer1.ThamSo.Text)
+        f.Ttunam.Text = "2021"
+        f.Ttuthang.Text = ""
         f.Button2.PerformClick()
-        Assert.Equal({"Xem lại kỳ thống kê!"}, k.ThongBao)
+        Assert.False(f.thung.Visible)
+        Assert.Equal({"Xem lại kỳ thống kê!", "Xem lại kỳ thống kê!"}, k.ThongBao)
     End Sub
 
     <Fact>
@@ -85,6 +93,6 @@ Public Class KhaiThacTests
             Assert.Equal(dong, Enumerable.Range(2, 3).Select(Function(r) ws.Cell(r, 1).GetString() & "|" & ws.Cell(r, 2).GetString() & "|" & ws.Cell(r, 3).GetString()))
         End Using
         f.Button1.PerformClick()
-        Assert.Equal({"Đã thực hiện xong!", "Tên file không hợp lệ hoặc đã tồn tại!", "Đã thực hiện xong!"}, k.ThongBao)
+        Assert.Equal({"Đã thực hiện xong!", "Tên file không hợp lệ hoặc đã tồn tại!" & vbCrLf & "Table 'tonghop' already exists."}, k.ThongBao)
     End Sub
 End Class

@@ -126,7 +126,12 @@ Public Class NhapTests
         bam("Bghi")
         bam("Bshowdata")
         Assert.Equal({"001|1|7"}, luoi())
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, k.ThongBao)
+        dluoi.CurrentCell = dluoi.Rows(0).Cells(0)
+        bam("Button3")
+        bam("bthungt")
+        Assert.Empty(k.Du(doc))
+        Assert.Equal("", f.Controls("dv").Text)
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã xóa!"}, k.ThongBao)
         k.ThongBao.Clear()
     End Sub
 
