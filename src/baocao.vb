@@ -7,7 +7,7 @@ Public Class baocao
         ReportViewer1.Reset()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles bthoat.Click
+    Private Sub bthoat_Click(sender As Object, e As EventArgs) Handles bthoat.Click
         ReportViewer1.Reset()
         Me.Close()
     End Sub

@@ -4,7 +4,7 @@ Imports System.ComponentModel
 Partial Public Class fnhap2
     Inherits System.Windows.Forms.Form
 
-    Private Sub nhap_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub fnhap2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim da As New OleDbDataAdapter
         If Mid(_bang, 1, 2) = "hd" Then Text = "Thống kê cấp huyện"
@@ -94,7 +94,7 @@ Partial Public Class fnhap2
         ShowData(CurrentRow)
     End Sub
 
-    Private Sub nhap_down(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub fnhap2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyData = Keys.Enter Or e.KeyData = Keys.Down Or e.KeyData = Keys.Up Then
             e.SuppressKeyPress = True
             If e.KeyData = Keys.Up Then

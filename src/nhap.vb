@@ -97,7 +97,7 @@ Public Class nhap
         ShowData(CurrentRow)
     End Sub
 
-    Private Sub nhap_down(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub nhap_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyData = Keys.Enter Or e.KeyData = Keys.Down Or e.KeyData = Keys.Up Then
             e.SuppressKeyPress = True
             If e.KeyData = Keys.Up Then
