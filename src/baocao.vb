@@ -13,18 +13,18 @@ Public Class baocao
     End Sub
 
     Private Sub btonghop_Click(sender As Object, e As EventArgs) Handles btonghop.Click
-        Dim fkn As New OleDbConnection
+        Dim cnchung As New OleDbConnection
         Dim doc As OleDbDataAdapter
         Dim dta As New DataTable
         Dim cmm As New OleDbCommand
-        fkn.ConnectionString = _fchung
-        fkn.Open()
+        cnchung.ConnectionString = _fchung
+        cnchung.Open()
         ' Closing brackets in _bieu are doubled so the table name stays one bracketed identifier.
-        doc = New OleDbDataAdapter("select * from [nen" + Replace(_bieu, "]", "]]") + "]", fkn)
+        doc = New OleDbDataAdapter("select * from [nen" + Replace(_bieu, "]", "]]") + "]", cnchung)
         Try
             doc.Fill(dta)
         Finally
-            fkn.Close()
+            cnchung.Close()
         End Try
         'Code báo cáo
         'Chèn dữ liệu

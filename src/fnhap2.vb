@@ -263,11 +263,11 @@ Partial Public Class fnhap2
 
         If dluoi.CurrentRow IsNot Nothing Then
             Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
-            Dim ds1 As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
+            Dim id As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
             Dim n As Integer = ds.Tables(_bang).Rows.Count
 
             For i As Integer = 0 To n - 1
-                If ds.Tables(_bang).Rows(i).Item("id").ToString = ds1 Then CurrentRow = i
+                If ds.Tables(_bang).Rows(i).Item("id").ToString = id Then CurrentRow = i
             Next
         End If
         ShowData(CurrentRow)
@@ -286,14 +286,14 @@ Partial Public Class fnhap2
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
-        Dim ds As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
-        If ds <> Nothing Then
+        Dim id As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
+        If id <> Nothing Then
             Dim com As New OleDbCommand
             Dim da As New OleDbDataAdapter
             con = New OleDbConnection(_fdata)
             con.Open()
             Dim xoa As String
-            xoa = "delete from " & _bang & " where id=" & ds
+            xoa = "delete from " & _bang & " where id=" & id
             Try
                 com = New OleDbCommand(xoa, con)
                 com.ExecuteNonQuery()
@@ -322,8 +322,8 @@ Partial Public Class fnhap2
 
         Dim sql As String
         Dim vals As New System.Collections.Generic.List(Of Object)
-        Dim n As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
-        If n <> Nothing Then
+        Dim id As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
+        If id <> Nothing Then
             sql = "update " & _bang & " set dv=?"
             For i As Integer = _struongp1 + 1 To _struongp2
                 sql = sql & ",D" & i.ToString & "=?"

@@ -146,70 +146,70 @@ Public Class khaithac
         End If
         Dim data As New OleDbConnection
         Dim com As New OleDbCommand
-        Dim t, tt As String
-        t = ""
+        Dim thangnam, xlenh As String
+        thangnam = ""
         data = New OleDbConnection(_fdata)
         data.Open()
         Try
             ' Both work tables are emptied first, so each run holds only the files of the chosen
             ' period.
-            Dim ttt As String = "delete from haicap1"
-            com = New OleDbCommand(ttt, data)
+            Dim xoa As String = "delete from haicap1"
+            com = New OleDbCommand(xoa, data)
             com.ExecuteNonQuery()
-            ttt = "delete from haicap2"
-            com = New OleDbCommand(ttt, data)
+            xoa = "delete from haicap2"
+            com = New OleDbCommand(xoa, data)
             com.ExecuteNonQuery()
             ' " True " keeps the WHERE clause valid when no unit filter is applied.
             Dim dk1 As String = " True "
             If Tdonvi.Text <> Nothing Then
                 dk1 = " dv=?"
             End If
-            Dim tram As String = _thumuc & "\data\B" & _bieu
-            Dim tamt As Integer
-            Dim thang As Integer
+            Dim tiento As String = _thumuc & "\data\B" & _bieu
+            Dim tuthang As Integer
+            Dim denthang As Integer
             For iNam = xtunam To xdennam
                 If iNam = xtunam Then
-                    tamt = xtuthang
+                    tuthang = xtuthang
                 Else
-                    tamt = 1
+                    tuthang = 1
                 End If
                 If iNam = xdennam Then
-                    thang = xdenthang
+                    denthang = xdenthang
                 Else
-                    thang = 12
+                    denthang = 12
                 End If
-                For iThang = tamt To thang
+                For iThang = tuthang To denthang
                     ' The file suffix is a two-digit month followed by the year minus 2000. For
                     ' example, month 3 of 2021 gives "0321", and the six-month code of 2020 gives
                     ' "1320".
-                    t = iThang.ToString & LTrim(iNam - 2000).ToString
+                    thangnam = iThang.ToString & LTrim(iNam - 2000).ToString
                     If iThang < 10 Then
-                        t = "0" & LTrim(iThang.ToString) & LTrim(iNam - 2000).ToString
+                        thangnam = "0" & LTrim(iThang.ToString) & LTrim(iNam - 2000).ToString
                     End If
                     ' A month whose data file does not exist is skipped without any message, so the
                     ' totals cover only the files that were found.
-                    If System.IO.File.Exists(tram & t & ".t" & _xdonvi) Then
+                    If System.IO.File.Exists(tiento & thangnam & ".t" & _xdonvi) Then
                         ' The district tables load for "Cấp huyện", "Cấp tỉnh+huyện" or an empty
                         ' level. The province tables load for every level except "Cấp huyện".
                         If Ccap.Text <> "Cấp tỉnh" Then
-                            tt = "INSERT INTO haicap1 select * from [hdata1] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                            com = New OleDbCommand(tt, data)
+                            xlenh = "INSERT INTO haicap1 select * from [hdata1] in '" & tiento & thangnam & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(xlenh, data)
                             ' OLE DB parameters are matched by position. Each command has one "?", so
                             ' exactly one value is added, and only when a unit is given.
                             If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
                             com.ExecuteNonQuery()
-                            tt = "INSERT INTO haicap2 select * from [hdata2] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                            com = New OleDbCommand(tt, data)
+                            xlenh = "INSERT INTO haicap2 select * from [hdata2] in '" & tiento & thangnam & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(xlenh, data)
                             If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
                             com.ExecuteNonQuery()
                         End If
                         If Ccap.Text <> "Cấp huyện" Then
-                            tt = "INSERT INTO haicap1 select * from [tdata1] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                            com = New OleDbCommand(tt, data)
+                            xlenh = "INSERT INTO haicap1 select * from [tdata1] in '" & tiento & thangnam & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(xlenh, data)
                             If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
                             com.ExecuteNonQuery()
-                            tt = "INSERT INTO haicap2 select * from [tdata2] in '" & tram & t & ".t" & _xdonvi & "' where " & dk1
-                            com = New OleDbCommand(tt, data)
+                            xlenh = "INSERT INTO haicap2 select * from [tdata2] in '" & tiento & thangnam & ".t" & _xdonvi & "' where " & dk1
+                            com = New OleDbCommand(xlenh, data)
                             If Tdonvi.Text <> Nothing Then com.Parameters.AddWithValue("dv", Tdonvi.Text)
                             com.ExecuteNonQuery()
                         End If
@@ -296,22 +296,22 @@ Public Class khaithac
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim ex As String = InputBox("Tên file Excel bao gồm cả thư mục", "Chuyển dữ liệu ra File Excel theo đơn vị")
-        If ex = Nothing Then Exit Sub
+        Dim tenfile As String = InputBox("Tên file Excel bao gồm cả thư mục", "Chuyển dữ liệu ra File Excel theo đơn vị")
+        If tenfile = Nothing Then Exit Sub
         Dim data As New OleDbConnection
         Dim com As New OleDbCommand
         data = New OleDbConnection(_fdata)
         data.Open()
         Try
-            Dim zz As String
+            Dim xlenh As String
             ' This reuses the SELECT from the last grid query, so a per-unit button must run
             ' first. ".xlsx" is appended, so the entered name has no extension.
-            zz = fsql & " INTO [Excel 12.0 Xml;DATABASE=" & ex & ".xlsx;HDR=Yes;].[tonghop] " & lsql
-            com = New OleDbCommand(zz, data)
+            xlenh = fsql & " INTO [Excel 12.0 Xml;DATABASE=" & tenfile & ".xlsx;HDR=Yes;].[tonghop] " & lsql
+            com = New OleDbCommand(xlenh, data)
             com.ExecuteNonQuery()
             MsgBox("Đã thực hiện xong!")
-        Catch ex1 As Exception
-            MsgBox("Tên file không hợp lệ hoặc đã tồn tại!" & vbCrLf & ex1.Message)
+        Catch ex As Exception
+            MsgBox("Tên file không hợp lệ hoặc đã tồn tại!" & vbCrLf & ex.Message)
         End Try
         data.Close()
         com.Dispose()

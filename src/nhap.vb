@@ -260,11 +260,11 @@ Public Class nhap
 
         If dluoi.CurrentRow IsNot Nothing Then
             Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
-            Dim ds1 As String = row.Cells(_struongp1 + 1).Value.ToString
+            Dim id As String = row.Cells(_struongp1 + 1).Value.ToString
             Dim n As Integer = ds.Tables(_bang).Rows.Count
 
             For i As Integer = 0 To n - 1
-                If ds.Tables(_bang).Rows(i).Item("id").ToString = ds1 Then CurrentRow = i
+                If ds.Tables(_bang).Rows(i).Item("id").ToString = id Then CurrentRow = i
             Next
         End If
         ShowData(CurrentRow)
@@ -283,14 +283,14 @@ Public Class nhap
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
-        Dim ds As String = row.Cells(_struongp1 + 1).Value.ToString
-        If ds <> Nothing Then
+        Dim id As String = row.Cells(_struongp1 + 1).Value.ToString
+        If id <> Nothing Then
             Dim com As New OleDbCommand
             Dim da As New OleDbDataAdapter
             con = New OleDbConnection(_fdata)
             con.Open()
             Dim xoa As String
-            xoa = "delete from " & _bang & " where id=" & ds
+            xoa = "delete from " & _bang & " where id=" & id
             Try
                 com = New OleDbCommand(xoa, con)
                 com.ExecuteNonQuery()
@@ -319,8 +319,8 @@ Public Class nhap
 
         Dim sql As String
         Dim vals As New System.Collections.Generic.List(Of Object)
-        Dim n As String = row.Cells(_struongp1 + 1).Value.ToString
-        If n <> Nothing Then
+        Dim id As String = row.Cells(_struongp1 + 1).Value.ToString
+        If id <> Nothing Then
             sql = "update " & _bang & " set dv=?"
             For i As Integer = 1 To _struongp1
                 sql = sql & ",D" & i.ToString & "=?"
