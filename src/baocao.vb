@@ -16,7 +16,6 @@ Public Class baocao
         Dim cnchung As New OleDbConnection
         Dim doc As OleDbDataAdapter
         Dim dta As New DataTable
-        Dim cmm As New OleDbCommand
         cnchung.ConnectionString = _fchung
         cnchung.Open()
         ' Closing brackets in _bieu are doubled so the table name stays one bracketed identifier.
@@ -73,7 +72,6 @@ Public Class baocao
         ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
         doc.Dispose()
         dta.Dispose()
-        cmm.Dispose()
     End Sub
 
 End Class

@@ -30,7 +30,7 @@ Partial Public Class fnhap2
         con.Open()
         msql = "select dv"
         For i As Integer = _struongp1 + 1 To _struongp2
-            msql = msql & ",d" & (i).ToString & " as d" & (i).ToString
+            msql = msql & ",d" & i.ToString & " as d" & i.ToString
         Next
         msql = msql & ",id from " & _bang
         da = New OleDbDataAdapter(msql, con)
@@ -262,7 +262,7 @@ Partial Public Class fnhap2
     Private Sub bthungt_Click_1(sender As Object, e As System.EventArgs) Handles bthungt.Click
 
         If dluoi.CurrentRow IsNot Nothing Then
-            Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+            Dim row As DataGridViewRow = dluoi.Rows.Item(dluoi.CurrentRow.Index)
             Dim id As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
             Dim n As Integer = ds.Tables(_bang).Rows.Count
 
@@ -285,7 +285,7 @@ Partial Public Class fnhap2
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+        Dim row As DataGridViewRow = dluoi.Rows.Item(dluoi.CurrentRow.Index)
         Dim id As String = row.Cells(_struongp2 - _struongp1 + 1).Value.ToString
         If id <> Nothing Then
             Dim com As New OleDbCommand
@@ -316,7 +316,7 @@ Partial Public Class fnhap2
 
         Dim com As New OleDbCommand
         Dim da As New OleDbDataAdapter
-        Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+        Dim row As DataGridViewRow = dluoi.Rows.Item(dluoi.CurrentRow.Index)
         con = New OleDbConnection(_fdata)
         con.Open()
 

@@ -16,7 +16,6 @@ Public Class khaithac
         tbaocao("haicap2", _struongp1 + 1, _struongp2)
         _bang = "haicap"
 
-        Dim ham As New OleDbCommand
         Dim cn As New OleDb.OleDbConnection
         Dim datatable As New DataTable
         Dim adapter As OleDbDataAdapter
@@ -89,7 +88,6 @@ Public Class khaithac
         ReportViewer1.LocalReport.SetParameters(rpt)
         ReportViewer1.RefreshReport()
         adapter.Dispose()
-        ham.Dispose()
     End Sub
     Private Sub Bkhaithac_Click(sender As Object, e As EventArgs) Handles Bkhaithac.Click
         ' The table name depends on the level and is set before the lookup dialog opens. An empty
@@ -119,7 +117,6 @@ Public Class khaithac
         If mnam.Text <> Nothing Then
             xcanam = mnam.Text
         End If
-        Dim xcapbc = "Cộng dồn "
         ' In period mode both years are set to the single entered year, and both months are set to
         ' the same period code.
         If xcanam > 0 Then
@@ -182,9 +179,9 @@ Public Class khaithac
                     ' The file suffix is a two-digit month followed by the year minus 2000. For
                     ' example, month 3 of 2021 gives "0321", and the six-month code of 2020 gives
                     ' "1320".
-                    thangnam = iThang.ToString & LTrim(iNam - 2000).ToString
+                    thangnam = iThang.ToString & (iNam - 2000).ToString
                     If iThang < 10 Then
-                        thangnam = "0" & LTrim(iThang.ToString) & LTrim(iNam - 2000).ToString
+                        thangnam = "0" & iThang.ToString & (iNam - 2000).ToString
                     End If
                     ' A month whose data file does not exist is skipped without any message, so the
                     ' totals cover only the files that were found.

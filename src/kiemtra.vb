@@ -17,7 +17,6 @@ Public Class kiemtra
         'kiểm trả cấp tỉnh DONVI,MA
         thloi()
         Dim con1 As New OleDbConnection
-        Dim cmd1 As New OleDbCommand
         Dim adapter As New OleDbDataAdapter
         Dim table As New DataTable
         'noi dung
@@ -49,8 +48,6 @@ Public Class kiemtra
         Me.ReportViewer1.RefreshReport()
         adapter.Dispose()
         table.Dispose()
-        cmd1.Dispose()
-        cmd1.Dispose()
     End Sub
 
     ''' <summary>
@@ -81,7 +78,7 @@ Public Class kiemtra
         Dim writertest = My.Computer.FileSystem.OpenTextFileWriter(Module1._thumuc & "test.txt", False)
         writertest.WriteLine("KẾT QUẢ KIỂM TRA DỮ LIỆU")
         writertest.WriteLine("Biểu số " & _bieu & "; Kỳ " & Chinh.Lky.Text)
-        Using conketqua = con
+        Using con
             cmd = New OleDbCommand("SELECT * FROM inloi order by dv", con)
             Dim Reader As OleDbDataReader = cmd.ExecuteReader()
             While Reader.Read()
@@ -100,7 +97,7 @@ Public Class kiemtra
     ''' from the dv list in chung.mdb, codes used by more than one row, and then each loaded rule.
     ''' </summary>
     Sub thloi()
-        Dim i As Integer = Nothing
+        Dim i As Integer
         Dim con1 As New OleDbConnection
         Dim cmd1 As New OleDbCommand
         con1 = New OleDbConnection(_fdata)

@@ -33,7 +33,7 @@ Public Class nhap
         con.Open()
         msql = "select dv"
         For i As Integer = 1 To _struongp1
-            msql = msql & ",d" & (i).ToString & " as d" & (i).ToString
+            msql = msql & ",d" & i.ToString & " as d" & i.ToString
         Next
         msql = msql & ",id from " & _bang
         da = New OleDbDataAdapter(msql, con)
@@ -259,7 +259,7 @@ Public Class nhap
     Private Sub bthungt_Click_1(sender As Object, e As System.EventArgs) Handles bthungt.Click
 
         If dluoi.CurrentRow IsNot Nothing Then
-            Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+            Dim row As DataGridViewRow = dluoi.Rows.Item(dluoi.CurrentRow.Index)
             Dim id As String = row.Cells(_struongp1 + 1).Value.ToString
             Dim n As Integer = ds.Tables(_bang).Rows.Count
 
@@ -282,7 +282,7 @@ Public Class nhap
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+        Dim row As DataGridViewRow = dluoi.Rows.Item(dluoi.CurrentRow.Index)
         Dim id As String = row.Cells(_struongp1 + 1).Value.ToString
         If id <> Nothing Then
             Dim com As New OleDbCommand
@@ -313,7 +313,7 @@ Public Class nhap
 
         Dim com As New OleDbCommand
         Dim da As New OleDbDataAdapter
-        Dim row As DataGridViewRow = dluoi.Rows.Item((dluoi.CurrentRow.Index))
+        Dim row As DataGridViewRow = dluoi.Rows.Item(dluoi.CurrentRow.Index)
         con = New OleDbConnection(_fdata)
         con.Open()
 
