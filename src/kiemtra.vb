@@ -123,7 +123,6 @@ Public Class kiemtra
                 cmd1 = New OleDbCommand(strSQL, con1)
                 cmd1.ExecuteNonQuery()
             Next
-            cmd1.Dispose()
         Finally
             con1.Close()
         End Try
